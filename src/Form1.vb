@@ -94,8 +94,8 @@ Public Class Form1
         i = 1
         ComboBox1.Items.Clear()
         For Each fichier In My.Computer.FileSystem.GetDirectories(My.Settings.DossierBilans)
-            ' Keeps the last path segment, so "...\Bilans\CM1" gives "CM1".
-            i = fichier.LastIndexOf("\")
+            ' Keeps the last path segment, so "...\Bilans\CM1" gives "CM1" ("/" under Mono).
+            i = fichier.LastIndexOf(IO.Path.DirectorySeparatorChar)
             k = fichier.Length
             fichier = fichier.Substring(i + 1, k - i - 1)
             ComboBox1.Items.Add(fichier)
@@ -125,8 +125,8 @@ Public Class Form1
         ' Abonnement aux élèves (nom)
         i = 1
         For Each fichier In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.CurrentDirectory)
-            i = fichier.LastIndexOf("\")
-            ' Takes the name between the last backslash and the last dot, so "...\CM1\Dupont.txt"
+            i = fichier.LastIndexOf(IO.Path.DirectorySeparatorChar)
+            ' Takes the name between the last directory separator and the last dot, so "...\CM1\Dupont.txt"
             ' gives "Dupont". Every file is expected to have an extension.
             j = fichier.LastIndexOf(".")
             k = fichier.Length
@@ -432,7 +432,7 @@ Public Class Form1
         TexteDictee.Clear()
         ' Without an overwrite argument DownloadFile fails if ddj.txt already exists. The file is
         ' deleted after reading and again at start-up.
-        My.Computer.Network.DownloadFile("http://ecole.example/DDJ/ddj.txt", My.Settings.Dossier & "\ddj.txt")
+        My.Computer.Network.DownloadFile(My.Settings.AdresseDDJ, My.Settings.Dossier & "\ddj.txt")
 
         ' Lecture du fichier
         Dim sr As New System.IO.StreamReader(My.Settings.Dossier & "\ddj.txt")
