@@ -59,7 +59,7 @@ Partial Class Apropos
         Me.MinimizeBox = False
         Me.Name = "Apropos"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "A propos de DICTEE"
         Me.ResumeLayout(False)
 

@@ -223,6 +223,7 @@ Public Class Form1
 
         If j = ligne Then
             bilan = ""
+            lignebilan = ""
             ' Ecrire la date
             bilan = bilan & madate.ToString("D") & vbNewLine & vbNewLine
             ' Ecrire la classe et le nom
