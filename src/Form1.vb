@@ -126,8 +126,8 @@ Public Class Form1
         i = 1
         For Each fichier In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.CurrentDirectory)
             i = fichier.LastIndexOf(IO.Path.DirectorySeparatorChar)
-            ' Takes the name between the last directory separator and the last dot, so "...\CM1\Dupont.txt"
-            ' gives "Dupont". Every file is expected to have an extension.
+            ' Takes the name between the last directory separator and the last dot, so
+            ' "...\CM1\Dupont.txt" gives "Dupont". Every file is expected to have an extension.
             j = fichier.LastIndexOf(".")
             k = fichier.Length
             fichier = fichier.Substring(i + 1, j - i - 1)
