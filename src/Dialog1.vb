@@ -5,7 +5,7 @@
 Public Class Dialog1
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim dictee As String
-        If TextBox2.Text.Trim(" ") = "" Or TextBox3.Text.Trim = "" Then
+        If TextBox2.Text.Trim = "" Or TextBox3.Text.Trim = "" Then
             MsgBox("Il faut un titre et un texte.", MsgBoxStyle.Exclamation, "Enseignant")
             Exit Sub
         End If
