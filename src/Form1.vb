@@ -293,10 +293,10 @@ Public Class Form1
     ''' </summary>
     Private Sub OuvrirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OuvrirToolStripMenuItem.Click
         OpenFileDialog1.InitialDirectory = My.Settings.Dossier
-        'On (ré)initialise les variables lorsque l'on ouvre une nouvelle dictée
-        init()
 
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            'On (ré)initialise les variables lorsque l'on ouvre une nouvelle dictée
+            init()
             TextBox2.Text = ""
             Label1.Text = ""
             TexteDictee.Clear()

@@ -95,6 +95,12 @@ Public Class Form1Tests
         Assert.Equal("Le chat", f.Label2.Text)
         Assert.Equal("Items: 0/2", f.ToolStripStatusLabel2.Text)
         Assert.Equal("Série : 1", f.ToolStripStatusLabel1.Text)
+        ' Cancelling the dialog leaves the dictation as it was.
+        f.Button1.PerformClick()
+        f.Button1.PerformClick()
+        Cliquer(AddressOf f.OuvrirToolStripMenuItem.PerformClick, Sub(d) d.DialogResult = DialogResult.Cancel)
+        Assert.Equal("Victor Hugo", f.Label1.Text)
+        Assert.True(f.Button1.Enabled And f.Button2.Enabled)
     End Sub
 
     <Fact>
