@@ -205,7 +205,7 @@ Public Class Form1
         Dim nom As String
         AcceptButton = Button1
         'On vérifie si le mot entré est le bon
-        If TextBox1.Text.ToString.Trim(" ") = TexteDictee(j).ToString.Trim(" ") Then
+        If TextBox1.Text.Trim(" ") = TexteDictee(j).ToString.Trim(" ") Then
             j = j + 1
             brep = brep + 1
             ' On écrit le nombre de mots réussis
@@ -403,7 +403,7 @@ Public Class Form1
         If LongueurReponse > (TexteDictee(j).ToString.Length) Then
             LongueurReponse = TexteDictee(j).ToString.Length
         End If
-        If TextBox1.Text.ToString = TexteDictee(j).ToString.Substring(0, LongueurReponse) Then
+        If TextBox1.Text = TexteDictee(j).ToString.Substring(0, LongueurReponse) Then
             TextBox1.ForeColor = Color.Black
         Else
             TextBox1.ForeColor = Color.Red
