@@ -202,7 +202,6 @@ Public Class Form1
         Dim reponse As MsgBoxResult
         Dim rep As MsgBoxStyle
         Dim titre As String
-        Dim nom As String
         AcceptButton = Button1
         'On vérifie si le mot entré est le bon
         If TextBox1.Text.Trim(" ") = TexteDictee(j).ToString.Trim(" ") Then
